@@ -1,0 +1,3 @@
+Public Class Mainform
+
+End Class
