@@ -14,13 +14,13 @@ Public Class StartTests
 
     <Fact>
     Sub StartOpensMainformWithTitleAndCrest()
-        Forms.Mainform = Nothing
+        MyProject.Forms.Mainform = Nothing
         Dim main As Form = New StartProbe().CreatedMainForm()
         main.Show()
-        Assert.Same(Forms.Mainform, main)
+        Assert.Same(MyProject.Forms.Mainform, main)
         Assert.True(main.Visible)
         Assert.Equal("BribeBex' Birthday's Utility", main.Text)
-        Assert.NotNull(Forms.Mainform.PictureBox1.Image)
+        Assert.NotNull(MyProject.Forms.Mainform.PictureBox1.Image)
         main.Close()
     End Sub
 
