@@ -7,5 +7,12 @@ Namespace My
         Protected Overrides Sub OnCreateMainForm()
             Me.MainForm = Global.FamilyBirthdays.Mainform
         End Sub
+
+        'Under Mono, GDI text rendering leaves a bordered AutoSize label (Label1, the age) blank.
+        Protected Shared Shadows ReadOnly Property UseCompatibleTextRendering() As Boolean
+            Get
+                Return True
+            End Get
+        End Property
     End Class
 End Namespace
