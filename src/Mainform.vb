@@ -30,6 +30,7 @@ Public Class Mainform
         For Each name As String In NamesComboBox.AutoCompleteCustomSource
             NamesComboBox.Items.Add(name)
         Next
+        Timer1.Start()
     End Sub
 
     Private Sub NamesComboBox_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles NamesComboBox.SelectedIndexChanged
@@ -47,6 +48,24 @@ Public Class Mainform
         Label14.Text = If(passed, CStr(passing), "")
         Lbldays.Text = (birthday - Today).Days
         LblAgeday.Text = Age(birth, birthday)
+    End Sub
+
+    Private Sub Timer1_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer1.Tick, DateLabel.Click, TimeLabel.Click
+        DateLabel.Text = Today
+        TimeLabel.Text = TimeOfDay
+    End Sub
+
+    Private Sub EndButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles EndButton.Click
+        Me.Close()
+    End Sub
+
+    Private Sub CreditsButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CreditsButton.Click
+        PictureBox2.Visible = True
+    End Sub
+
+    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
+        Me.Hide()
+        Form2.Show()
     End Sub
 
 End Class

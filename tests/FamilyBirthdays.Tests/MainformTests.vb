@@ -40,6 +40,48 @@ Public Class MainformTests
     End Sub
 
     <Fact>
+    Sub TimerKeepsDateAndTimeCurrent()
+        Dim main = ShownMainform()
+        Dim waited = Stopwatch.StartNew()
+        Do While main.TimeLabel.Text = "Time" AndAlso waited.ElapsedMilliseconds < 5000
+            Application.DoEvents()
+        Loop
+        Assert.Equal(CStr(Today), main.DateLabel.Text)
+        Assert.True(IsDate(main.TimeLabel.Text), main.TimeLabel.Text)
+        main.Close()
+    End Sub
+
+    <Fact>
+    Sub CreditsShowsTheProgrammersPicture()
+        Dim main = ShownMainform()
+        main.CreditsButton.PerformClick()
+        Assert.True(main.PictureBox2.Visible)
+        Assert.NotNull(main.PictureBox2.Image)
+        main.Close()
+    End Sub
+
+    <Fact>
+    Sub EndClosesTheMainWindow()
+        Dim main = ShownMainform()
+        main.EndButton.PerformClick()
+        Assert.True(main.IsDisposed)
+    End Sub
+
+    <Fact>
+    Sub SortedByDateAndBackReturnsTheSameMainWindow()
+        Dim main = ShownMainform()
+        main.Button1.PerformClick()
+        Assert.False(main.Visible)
+        Dim sorted = MyProject.Forms.Form2
+        Assert.True(sorted.Visible)
+        sorted.Button1.PerformClick()
+        Assert.True(sorted.IsDisposed)
+        Assert.True(main.Visible)
+        Assert.Same(main, MyProject.Forms.Mainform)
+        main.Close()
+    End Sub
+
+    <Fact>
     Sub AgeCountsOnlyBirthdaysReached()
         Assert.Equal(72, FamilyBirthdays.Mainform.Age(#5/21/1931#, #5/20/2004#))
         Assert.Equal(73, FamilyBirthdays.Mainform.Age(#5/21/1931#, #5/21/2004#))
